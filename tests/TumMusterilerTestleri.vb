@@ -17,7 +17,7 @@ Public Class TumMusterilerTestleri
             baglanti.Open()
             Dim komut = baglanti.CreateCommand()
             komut.CommandText = "insert into islemler (musteriID, aciklama, tutar, islemtarihi, birim, iskontooran) values ($musteri, $aciklama, $tutar, '2026-12-01', $birim, $oran)"
-            For Each islem In {(7, "Un", 12.5D, "kg", 4), (8, "Şeker", 30D, "adet", 0)}
+            For Each islem In {(8, "Şeker", 30D, "adet", 0), (7, "Un", 12.5D, "kg", 4)}
                 komut.Parameters.Clear()
                 komut.Parameters.AddWithValue("$musteri", islem.Item1)
                 komut.Parameters.AddWithValue("$aciklama", islem.Item2)
@@ -31,8 +31,9 @@ Public Class TumMusterilerTestleri
         Try
             Dim tbl = New ODSMusteriler().tumMusteriler()
             Assert.Equal(2, tbl.Rows.Count)
-            Assert.Equal({1, 7, "Un", 12.5D, "kg", 4}, Degerler(tbl.Rows(0)))
-            Assert.Equal({2, 8, "Şeker", 30D, "adet", 0}, Degerler(tbl.Rows(1)))
+            ' A whole amount in the first row must not make the later amounts whole.
+            Assert.Equal({1, 8, "Şeker", 30D, "adet", 0}, Degerler(tbl.Rows(0)))
+            Assert.Equal({2, 7, "Un", 12.5D, "kg", 4}, Degerler(tbl.Rows(1)))
         Finally
             AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
             SqliteConnection.ClearAllPools()
